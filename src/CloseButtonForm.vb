@@ -3,4 +3,7 @@
 ''' </summary>
 Public Class CloseButtonForm
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
 End Class

@@ -94,4 +94,12 @@ Public Class FormTests
         Assert.NotEqual("", mark)
         Assert.Equal(mark, forms.GameForm.Cell5.Tag)
     End Sub
+
+    <Fact>
+    Public Sub CloseButtonClosesTheInstructions()
+        Dim instructions As New CloseButtonForm()
+        instructions.Show()
+        instructions.Button1.PerformClick()
+        Assert.True(instructions.IsDisposed)
+    End Sub
 End Class
