@@ -1,11 +1,8 @@
 Imports System.Drawing
 Imports System.Reflection
 Imports System.Windows.Forms
-Imports WindowsApplication1
 Imports AppMy = WindowsApplication1.My
 Imports Xunit
-
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Drives the screens through their own buttons and cells, as a person clicking them would.
