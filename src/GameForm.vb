@@ -10,10 +10,9 @@ Public Class GameForm
         ' reset.
         For Each Item In Me.Controls        '所有區域
             If TypeOf Item Is Label Then    '只控制Label
-                Dim tmp = Item      '清空
-                tmp.text = ""
-                tmp.tag = ""
-                tmp.Image = Nothing
+                Item.Text = ""      '清空
+                Item.Tag = ""
+                Item.Image = Nothing
             End If
         Next
     End Sub
