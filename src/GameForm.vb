@@ -1,13 +1,13 @@
 Public Class GameForm
     Private Property Lamp As Point                      '宣告座標
     ''' <summary>
-    ''' T picks the next mark: True places O, False places X. It starts False, so X moves first.
+    ''' True places O next, False places X. It starts False, so X moves first.
     ''' </summary>
-    Private T As Boolean
+    Private OMovesNext As Boolean
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Clears every Label, Label1 too; emptying Label1.Text is what unlocks the cells. T is not
-        ' reset.
+        ' Clears every Label, Label1 too; emptying Label1.Text is what unlocks the cells. OMovesNext
+        ' is not reset.
         For Each Item In Me.Controls        '所有區域
             If TypeOf Item Is Label Then    '只控制Label
                 Item.Text = ""      '清空
@@ -17,7 +17,7 @@ Public Class GameForm
         Next
     End Sub
 
-    Private Sub C1_Click(sender As Object, e As EventArgs) Handles Cell1.Click, Cell2.Click, Cell3.Click, Cell4.Click, Cell5.Click, Cell6.Click,
+    Private Sub Cell_Click(sender As Object, e As EventArgs) Handles Cell1.Click, Cell2.Click, Cell3.Click, Cell4.Click, Cell5.Click, Cell6.Click,
         Cell7.Click, Cell8.Click, Cell9.Click
         ' Label1 starts as "訊息" and later holds the winner text, so clicks do nothing before Start
         ' and after a win.
@@ -25,14 +25,14 @@ Public Class GameForm
             ' An unset Tag also equals "", so fresh cells count as empty and taken cells are never
             ' overwritten.
             If sender.Tag = "" Then
-                If T = True Then
+                If OMovesNext = True Then
                     sender.Tag = "O"
                     sender.Image = My.Resources._22
                 Else
                     sender.Tag = "X"
                     sender.Image = My.Resources._33
                 End If
-                T = Not T
+                OMovesNext = Not OMovesNext
 
                 If chkWin() <> "" Then
                     Label1.Text = chkWin() + " 贏了!"
